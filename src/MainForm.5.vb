@@ -22,6 +22,22 @@ Partial Class MainForm
         Private INF_1() As String
         Private INF_2() As String
 
+        ''' <summary>
+        ''' The three arrays are kept by reference, so what Review writes shows at the next DrawMe.
+        ''' </summary>
+        Public Sub New(ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal aColorType As Long, ByVal index As Long, ByVal panel As Control, ByVal inf0() As String, ByVal inf1() As String, ByVal inf2() As String)
+            A_Rect = New Rectangle(x, y, width, height)
+            ' DrawMe sets the fill's width.
+            I_Rect = New Rectangle(x, y, 0, height)
+            F_Rect = New RectangleF(x, y, width, height)
+            ColorType = aColorType
+            i1 = index
+            LHwnd = panel
+            INF_0 = inf0
+            INF_1 = inf1
+            INF_2 = inf2
+        End Sub
+
         Public Function GetPanel() As Control
             Return LHwnd
         End Function

@@ -15,6 +15,22 @@ Partial Friend Class MainForm
     Dim ffonts As Microsoft.VisualBasic.Collection
     Private components As System.ComponentModel.IContainer
     Const NBWINDOWS As Short = 7
+    ' Bar indexes into info1_0, info1_1, info1_2 and All_Bars, as Review and Review2 use them.
+    Const HP As Short = 8
+    Const MANA As Short = 10
+    Const MOVES As Short = 12
+    Const AUTO_UP As Short = 14
+    Const TREE_FOR_100 As Short = 16
+    Const POSITION As Short = 20
+    Const MONEY As Short = 21
+    Const [CLASS] As Short = 48
+    Const TOT_MOVES As Short = 49
+    Const MORTAL_CURRENT As Short = 50
+    Const IMMORTAL_CURRENT As Short = 51
+    ' The pages shown at start: SStab1 "Main", ToolsTabs "History", InfoTabs "Life".
+    Const INFO_WINDOW As Short = 0
+    Const T_T As Short = 0
+    Const I_PROMPT As Short = 1
     ''' <summary>
     ''' Bulk and FlagsForm are each created once per MainForm, while it is being constructed and
     ''' before InitializeComponent runs.
@@ -95,6 +111,10 @@ Partial Friend Class MainForm
     ''' 61 entries, indices 0 through 60.
     ''' </summary>
     Dim inf(60) As Boolean
+    ''' <summary>
+    ''' The unfinished MSMP block that Digest keeps from one arrival to the next.
+    ''' </summary>
+    Dim c As String
 
     'Constant for WAPI VScrollBar Bottom
     Private Const WM_VSCROLL = &H115
