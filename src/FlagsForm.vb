@@ -21,14 +21,15 @@ Friend Class FlagsForm
         For i = 0 To 99
             b = New myButton(i)
             b.SetBounds((i Mod 10) * 48 + 4, (i \ 10) * 28 + 4, 44, 24)
-            AddHandler b.CheckStateChanged, AddressOf TRGFLAG_CheckStateChanged
+            AddHandler b.CheckedChanged, AddressOf TRGFLAG_CheckedChanged
             Me.Controls.Add(b)
             TRGFLAG.Add(b, i.ToString)
         Next
     End Sub
 
-    Private Sub TRGFLAG_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-        cb.localFlags(eventSender.Index) = eventSender.Checked
+    Private Sub TRGFLAG_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        Dim b As myButton = CType(eventSender, myButton)
+        cb.localFlags(b.Index) = b.Checked
     End Sub
 
     Private Sub FlagsForm_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
