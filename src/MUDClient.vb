@@ -66,10 +66,11 @@ Public Class mudClient
 
     Public Sub Disconnect()
         If Connected Then
-            ' The receive loop never checks CancellationPending; it ends when the disconnect makes
-            ' Receive return 0 or throw.
+            ' The receive loop never checks CancellationPending; it ends when the shutdown makes
+            ' Receive return 0 or throw. Shutdown also lets the server see the end.
             worker.CancelAsync()
             If Not clientSocket Is Nothing Then
+                clientSocket.Shutdown(SocketShutdown.Both)
                 clientSocket.Disconnect(True)
                 Connected = False
                 RaiseEvent OnDisConnectionEvent(Me, Nothing)
@@ -81,9 +82,10 @@ Public Class mudClient
 
 #Region "Send Methods"
     Public Sub Send(ByVal command As String)
-        ' Characters outside ASCII are sent as '?', and no line ending is added, so callers supply
-        ' it. Before the first Connect, clientSocket is Nothing.
-        Dim byteToS() As Byte = Encoding.ASCII.GetBytes(command)
+        ' Sent in Encoding.Default, as the receive side decodes, so telnet answers keep their bytes.
+        ' No line ending is added, so callers supply it. Before the first Connect, clientSocket is
+        ' Nothing.
+        Dim byteToS() As Byte = Encoding.Default.GetBytes(command)
         clientSocket.Send(byteToS, byteToS.Length, SocketFlags.None)
     End Sub
 

@@ -12,8 +12,8 @@ Partial Friend Class MainForm
 	
 	Private Sub s_ConnectEvent(ByVal eventSender As System.Object, ByVal eventArgs As ConnectionEventArgs) Handles s.OnConnectionEvent
         Me.CurrentFileName = Application.StartupPath & "\logs\" & ConnectedSite.SSname & "\H." & Today.ToString("yyyyMMdd") & ".txt"
-        If System.IO.Directory.Exists(Application.StartupPath & "\logs") = False Then
-            System.IO.Directory.CreateDirectory(Application.StartupPath & "\logs")
+        If System.IO.Directory.Exists(Application.StartupPath & "\logs\" & ConnectedSite.SSname) = False Then
+            System.IO.Directory.CreateDirectory(Application.StartupPath & "\logs\" & ConnectedSite.SSname)
 
         End If
 		Text1.Focus()
@@ -640,7 +640,7 @@ thenext:
                 End If
                 debug_print("ME     : IAC; WILL ;" & valopt(z1))
 
-                S_SendData(Chr(255) & Chr(251) & Chr(1))
+                S_SendData(Chr(255) & Chr(251) & Chr(z1))
 
                 t = t.Substring(3)
             Case 254    'IAC DONT

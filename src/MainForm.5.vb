@@ -231,14 +231,14 @@ Partial Class MainForm
 
         ' The loop ends when the server closes the stream (Receive returns 0) or when Receive
         ' throws after the socket is disconnected. The exception is swallowed so the worker ends
-        ' quietly.
+        ' quietly. Each arrival is handed to the UI thread through ProgressChanged.
         Try
             Do While True
                 Array.Clear(buffer, 0, 4095)
                 byteCount = workSocket.Receive(buffer, buffer.Length, SocketFlags.None)
                 If byteCount = 0 Then Exit Do
                 dataToProcess = Encoding.Default.GetString(buffer, 0, byteCount)
-                s_DataArrival(dataToProcess)
+                TCPListener.ReportProgress(0, dataToProcess)
             Loop
 
         Catch
