@@ -100,7 +100,7 @@ nope:
 		ldFile = FreeFile()
         FileOpen(ldFile, System.Windows.Forms.Application.StartupPath & "\" & CStr(IIf(_Option1_1.Checked, "G", "")) & "triggers\" & txtTRGLabel.Text, OpenMode.Output)
 		If Trim(TxtTrgFlags.Text) <> vbNullString Then
-			Print(ldFile, Trim(TxtTrgFlags.Text))
+			PrintLine(ldFile, Trim(TxtTrgFlags.Text))
 		End If
 		Print(ldFile, Trim(txtTRGBody.Text))
 		FileClose(ldFile)

@@ -597,7 +597,7 @@ exit_:
         nbTriggers = 0
 
         Load_triggers(Triggers, nbTriggers, "\triggers")
-        Load_triggers(GTriggers, nbGTriggers, "\gtriggers")
+        Load_triggers(GTriggers, nbGTriggers, "\Gtriggers")
     End Sub
 
 

@@ -37,6 +37,15 @@ Friend Module Helpers
         File.WriteAllText(DataPath("CONN.ZIG"), b.ToString)
     End Sub
 
+    ''' <summary>Answers the next message box of that title with the button of that caption.</summary>
+    Public Sub Answer(ByVal title As String, ByVal caption As String)
+        WhenShown(Of Form)(Sub(box)
+                               For Each b In box.Controls.OfType(Of Button)()
+                                   If b.Text.Replace("&", "") = caption Then b.PerformClick()
+                               Next
+                           End Sub, title)
+    End Sub
+
     Public Function OpenMain() As MainForm
         Dim f As New MainForm()
         f.Show()
@@ -46,7 +55,6 @@ Friend Module Helpers
 
     ''' <summary>Opens the main form on a site of server's and connects to it.</summary>
     Public Function OpenConnected(ByVal server As LoopbackServer, Optional ByVal msmp As Boolean = False) As MainForm
-        ResetData()
         WriteSites({"Test", "test", "127.0.0.1", server.Port.ToString, "0", msmp.ToString})
         Dim f = OpenMain()
         f.CMD_CONNECT.PerformClick()
@@ -85,13 +93,13 @@ Friend Module Helpers
         CallPrivate(f, "Text1_KeyPress", f.Text1, New KeyPressEventArgs(ChrW(13)))
     End Sub
 
-    ''' <summary>Runs action on the first visible form of type T once it is up, from a timer that
-    ''' ticks inside ShowDialog's message loop.</summary>
-    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T))
+    ''' <summary>Runs action on the first visible form of type T (and of that title, if given) once it
+    ''' is up, from a timer that ticks inside ShowDialog's message loop.</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal action As Action(Of T), Optional ByVal title As String = Nothing)
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms
-                                    If TypeOf f Is T AndAlso f.Visible Then
+                                    If TypeOf f Is T AndAlso f.Visible AndAlso (title Is Nothing OrElse f.Text = title) Then
                                         tm.Stop()
                                         action(CType(f, T))
                                         Exit For

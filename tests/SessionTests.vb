@@ -6,12 +6,14 @@ Public Class SessionTests
     <Fact>
     Public Sub ConnectSendsTheMsmpRequestOnlyForAnMsmpSite()
         Using server As New LoopbackServer
+            ResetData()
             Dim f = OpenConnected(server, True)
             Assert.True(Pump(Function() server.Received().EndsWith(ChrW(26) & vbLf)))
             Assert.Equal(ChrW(24) & "128,0,1" & ChrW(25) & "128,1,1" & ChrW(25) & "128,2,0" & ChrW(25) & "128,3,1" & ChrW(25) & ChrW(26) & vbLf, server.Received())
             CloseMain(f)
         End Using
         Using server As New LoopbackServer
+            ResetData()
             Dim f = OpenConnected(server, False)
             Assert.Equal("127.0.0.1", f.Site_Renamed.Text)
             Assert.False(f.CMD_CONNECT.Enabled)
@@ -24,6 +26,7 @@ Public Class SessionTests
     <Fact>
     Public Sub ReceivedTextShowsWithItsColoursAndBoxCharacters()
         Using server As New LoopbackServer
+            ResetData()
             Dim f = OpenConnected(server)
             server.Send(ChrW(27) & "[1;31mred" & ChrW(27) & "[0;32mgreen" & ChrW(27) & "[0m" & vbCrLf & ChrW(&HDA) & ChrW(&HC4) & ChrW(&HBF) & vbCrLf)
             ' Received text is handled on the UI thread, so it shows only once messages are pumped.
@@ -42,6 +45,7 @@ Public Class SessionTests
     <Fact>
     Public Sub TelnetEchoHidesAndShowsAndEachOptionIsAnswered()
         Using server As New LoopbackServer
+            ResetData()
             Dim f = OpenConnected(server)
             server.Send("Password: " & IAC & ChrW(251) & ChrW(1) & "secret")
             Assert.True(Pump(Function() f.t.Text.Contains("Password: ")))
@@ -74,6 +78,7 @@ Public Class SessionTests
     <Fact>
     Public Sub MsmpBlockAcrossTwoArrivalsUpdatesLabelsAndBars()
         Using server As New LoopbackServer
+            ResetData()
             Dim f = OpenConnected(server, True)
             server.Send("before" & ChrW(24) & "1,7,120" & ChrW(25) & "1,8,")
             Assert.True(Pump(Function() f.t.Text.Contains("before")))
@@ -91,6 +96,7 @@ Public Class SessionTests
     <Fact>
     Public Sub TypedCommandGoesOutWithItsVariableAndCrLf()
         Using server As New LoopbackServer
+            ResetData()
             Dim f = OpenConnected(server)
             Type(f, "#SV target orc")
             Type(f, "kill %TARGET")
@@ -103,6 +109,7 @@ Public Class SessionTests
     <Fact>
     Public Sub DisconnectEndsTheSessionAndConnectWorksAgain()
         Using server As New LoopbackServer
+            ResetData()
             Dim f = OpenConnected(server)
             f.CMD_DISCONNECT.PerformClick()
             Assert.True(Pump(Function() server.Closed))

@@ -71,6 +71,7 @@ Public Class StartTests
     <Fact>
     Public Sub BulkRunsEachLineOnOkAndNothingOnCancel()
         Using server As New LoopbackServer
+            ResetData()
             Dim f = OpenConnected(server)
             WhenShown(Of Bulk)(Sub(b)
                                    b.TXT_Bulk.Text = "say hi" & vbLf & "#ECHO 2 done"
