@@ -221,10 +221,10 @@ nope:
                     SStab1.TabPages.Item(Integer.Parse(Param1) + 2).Text = Param2
                 End If
             Case "UNLABELWINDOW", "ULW"
-                SStab1.TabPages.Item(2).Text = "Custom 1"
-                SStab1.TabPages.Item(3).Text = "Custom 2"
-                SStab1.TabPages.Item(4).Text = "Custom 3"
-                SStab1.TabPages.Item(5).Text = "Custom 4"
+                SStab1.TabPages.Item(3).Text = "Custom 1"
+                SStab1.TabPages.Item(4).Text = "Custom 2"
+                SStab1.TabPages.Item(5).Text = "Custom 3"
+                SStab1.TabPages.Item(6).Text = "Custom 4"
             Case "CLEARFLAGS", "CF"
                 debug_print("Clearing all flags")
                 For i = 0 To Me.FlagsForm.TRGFLAG.Count - 1

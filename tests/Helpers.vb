@@ -47,6 +47,10 @@ Friend Module Helpers
     End Sub
 
     Public Function OpenMain() As MainForm
+        ' A test that failed left its form open: its timers would still run.
+        For Each old In Application.OpenForms.OfType(Of MainForm)().ToList()
+            CloseMain(old)
+        Next
         Dim f As New MainForm()
         f.Show()
         Pump(Function() False, 100)
