@@ -221,6 +221,32 @@ Partial Friend Class MainForm
 		HistView.Visible = True
 	End Sub
 
+    Private Sub BSeek_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BSeek.Click
+        Dim F As Integer
+        ' Looks after the current selection, so each click finds the next place; with none left
+        ' nothing moves.
+        F = HistView.Text.IndexOf(Tseek.Text, HistView.SelectionStart + HistView.SelectionLength)
+        If F >= 0 Then
+            ' Focused, so that the selection shows.
+            HistView.Focus()
+            HistView.Select(F, Len(Tseek.Text))
+            HistView.ScrollToCaret()
+        End If
+    End Sub
+
+    Private Sub BFilter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BFilter.Click
+        Dim theline As String
+        If DList.SelectedIndex < 0 Then Exit Sub
+        HistView.Text = ""
+        ' Only the lines of the selected log that hold Tseek's text are replayed, through addText as
+        ' DList_DoubleClick does, so each keeps its colours.
+        For Each theline In Split(System.IO.File.ReadAllText(System.Windows.Forms.Application.StartupPath & "\logs\" & ConnectedSite.SSname & "\" & DList.Items(DList.SelectedIndex)), vbCrLf)
+            If InStr(theline, Tseek.Text) > 0 Then
+                addText(theline & vbCrLf, 6, 2)
+            End If
+        Next
+    End Sub
+
     Private Function Get_Position(ByRef v As Integer) As String
 
         ' Values 0 to 15 have names. Anything else gives "Unknown".
