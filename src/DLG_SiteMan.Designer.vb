@@ -396,7 +396,7 @@ Partial Class DLG_SiteMan
         '
         'DLG_SiteMan
         '
-        Me.AcceptButton = Me.CancelButton_Renamed
+        Me.AcceptButton = Me.OKButton
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 14)
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))

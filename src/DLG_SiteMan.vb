@@ -149,7 +149,7 @@ Boi: i = -1
         frmSaved.Visible = True
         Application.DoEvents()
 
-        Kill(Application.StartupPath & "\CONN.ZIG")
+        If Dir(Application.StartupPath & "\CONN.ZIG") <> "" Then Kill(Application.StartupPath & "\CONN.ZIG")
         f1 = FreeFile()
         FileOpen(f1, Application.StartupPath & "\CONN.ZIG", OpenMode.Output)
 
@@ -179,6 +179,8 @@ nota:
     Private Sub SitesList_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SitesList.SelectedIndexChanged
         Dim i As Integer
 
+        ' With the selection cleared there is no item to show.
+        If SitesList.SelectedIndex < 0 Then Exit Sub
         For i = LBound(t) To UBound(t)
             If t(i).SName = SitesList.Items(SitesList.SelectedIndex).ToString() Then Exit For
         Next

@@ -71,14 +71,16 @@ nope:
 	End Sub
 	Private Sub btnmacrosdelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BTNMacrosDelete.Click
 		If MsgBox("Please confirm macro deletion", MsgBoxStyle.YesNo, "Deletion confirmation") = MsgBoxResult.Yes Then
-			Kill(System.Windows.Forms.Application.StartupPath & "\macros\" & CStr(IIf(MListName.Text <> "Main" And OverRide <> vbNullString, OverRide & "\", "")) & txtMacrosLabel.Text)
+			' File.Delete, unlike Kill, takes the "?" of the default name literally, not as a wildcard.
+			System.IO.File.Delete(System.Windows.Forms.Application.StartupPath & "\macros\" & CStr(IIf(MListName.Text <> "Main" And OverRide <> vbNullString, OverRide & "\", "")) & txtMacrosLabel.Text)
 			brefresh3_Click(brefresh3, New System.EventArgs())
 			btnmacrosNew_Click(BTNMacrosNew, New System.EventArgs())
 		End If
 	End Sub
 	Private Sub btnTRGDelete_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnTRGDelete.Click
 		If MsgBox("Please confirm trigger deletion", MsgBoxStyle.YesNo, "Deletion confirmation") = MsgBoxResult.Yes Then
-            Kill(System.Windows.Forms.Application.StartupPath & "\" & CStr(IIf(_Option1_1.Checked, "G", "")) & "triggers\" & txtTRGLabel.Text)
+            ' As for macros, the "?" of the default name must not act as a wildcard.
+            System.IO.File.Delete(System.Windows.Forms.Application.StartupPath & "\" & CStr(IIf(_Option1_1.Checked, "G", "")) & "triggers\" & txtTRGLabel.Text)
 			brefresh2_Click(brefresh2, New System.EventArgs())
 			btnTRGNew_Click(btnTRGNew, New System.EventArgs())
 		End If
@@ -191,7 +193,7 @@ nope:
             Case "SETFLAG", "SF"
                 Param1 = GetFirstWord(sCmd)
                 Param2 = GetFirstWord(sCmd)
-                If Val(Param1) > Me.FlagsForm.TRGFLAG.Count Or Val(Param1) < 0 Then
+                If Val(Param1) >= Me.FlagsForm.TRGFLAG.Count Or Val(Param1) < 0 Then
                     debug_print("Flag " & Val(Param1) & " out of boundries 0," & FlagsForm.TRGFLAG.Count - 1)
                 Else
                     If Param2 = "0" Then
@@ -206,7 +208,7 @@ nope:
             Case "LABELFLAG", "LF"
                 Param1 = GetFirstWord(sCmd)
                 Param2 = GetFirstWord(sCmd)
-                If Val(Param1) > Me.FlagsForm.TRGFLAG.Count Or Val(Param1) < 0 Then
+                If Val(Param1) >= Me.FlagsForm.TRGFLAG.Count Or Val(Param1) < 0 Then
                     debug_print("Flag " & Val(Param1) & " out of boundries 0," & FlagsForm.TRGFLAG.Count - 1)
                 Else
                     CType(Me.FlagsForm.TRGFLAG(Param1), myButton).Text = Param2
@@ -234,7 +236,7 @@ nope:
 
             Case "SWITCHFLAG", "SWF"
                 Param1 = GetFirstWord(sCmd)
-                If Val(Param1) > Me.FlagsForm.TRGFLAG.Count Or Val(Param1) < 0 Then
+                If Val(Param1) >= Me.FlagsForm.TRGFLAG.Count Or Val(Param1) < 0 Then
                     debug_print("Flag " & Val(Param1) & " out of boundries 0," & FlagsForm.TRGFLAG.Count - 1)
                 Else
                     CType(Me.FlagsForm.TRGFLAG(Param1), myButton).CheckState = IIf(CType(Me.FlagsForm.TRGFLAG(Param1), myButton).CheckState = CheckState.Checked, CheckState.Unchecked, CheckState.Checked)

@@ -35,8 +35,13 @@ Public Class StartTests
                     d.TXT_Aport.Text = "4001"
                     d.CMD_SiteAdd.PerformClick()
                 Next
+                ' A cleared selection has no item to show, and throws nothing.
+                d.SitesList.SelectedIndex = 0
+                d.SitesList.SelectedIndex = -1
                 d.SitesList.SelectedIndex = 0
                 d.CMD_SiteDelete.PerformClick()
+                ' Save writes CONN.ZIG even when it has gone meanwhile.
+                File.Delete(DataPath("CONN.ZIG"))
                 d.OKButton.PerformClick()
                 d.CancelButton_Renamed.PerformClick()
             End Sub)
@@ -65,6 +70,12 @@ Public Class StartTests
         Type(f, "#CF")
         Assert.False(f.localFlags(3))
         Assert.Equal("3", button3.Text)
+        f.DebugInfo.Checked = True
+        For Each line In {"#SF 100 1", "#LF 100 X", "#SWF 100"}
+            f.DBGWindow.Text = ""
+            Type(f, line)
+            Assert.Contains("Flag 100 out of boundries 0,99", f.DBGWindow.Text)
+        Next
         CloseMain(f)
     End Sub
 
