@@ -152,14 +152,15 @@ Partial Friend Class MainForm
             arg = Mid(s, 1, spc - 1)
 
             s = Mid(s, spc + 1)
-			' Arguments fill %1, %2, ... in the order they appear.
-			mac = Replace(mac, "%" & Trim(Str(argNum)), arg)
+			' Arguments fill %1, %2, ... in the order they appear. A placeholder is matched whole,
+			' so filling %1 leaves %10 to %19 alone.
+			mac = System.Text.RegularExpressions.Regex.Replace(mac, "%" & Trim(Str(argNum)) & "(?![0-9])", Function(m) arg)
 			argNum = argNum + 1
 		Loop 
 		' Placeholders with no matching argument, up to %20, are removed. With two arguments, %3
 		' to %20 become empty.
 		For i = argNum To 20
-			mac = Replace(mac, "%" & Trim(Str(i)), "")
+			mac = System.Text.RegularExpressions.Regex.Replace(mac, "%" & Trim(Str(i)) & "(?![0-9])", "")
 		Next 
 		Execute(mac)
 	
@@ -196,7 +197,7 @@ Partial Friend Class MainForm
 		HistView.SuspendLayout()
         ' A log is fed through addText in chunks of 32768 characters. Chunk carries any escape
         ' sequence split across a chunk border.
-        If DList.items(DList.SelectedIndex) <> "" Then
+        If DList.SelectedIndex >= 0 AndAlso DList.items(DList.SelectedIndex) <> "" Then
             sofar = 0
             Label8.Visible = True
             buff = System.IO.File.ReadAllText(System.Windows.Forms.Application.StartupPath & "\logs\" & ConnectedSite.SSname & "\" & DList.items(DList.SelectedIndex))
@@ -323,7 +324,7 @@ Partial Friend Class MainForm
 		txtTRGBody.Text = ""
 		TxtTrgFlags.Text = ""
 		txtTRGLabel.Text = ""
-        If TList.items(TList.SelectedIndex) <> "" Then
+        If TList.SelectedIndex >= 0 AndAlso TList.items(TList.SelectedIndex) <> "" Then
             txtTRGLabel.Text = TList.items(TList.SelectedIndex)
             file = FreeFile
             ' The Option1_1 check selects the "Gtriggers" folder instead of "triggers".
@@ -348,7 +349,7 @@ Partial Friend Class MainForm
 		Dim file As Integer
 		txtMacrosLabel.Text = ""
 		txtMacrosCommands.Text = ""
-		If Mlist.Items(Mlist.SelectedIndex).ToString <> "" Then
+		If Mlist.SelectedIndex >= 0 AndAlso Mlist.Items(Mlist.SelectedIndex).ToString <> "" Then
 			txtMacrosLabel.Text = Mlist.Items(Mlist.SelectedIndex).ToString
             file = FreeFile()
 
@@ -531,7 +532,7 @@ exit_:
 
             i = 0
             tabTriggers(nbTriggersInTab - 1).Flags(i).nbFlags = 0
-            Do Until (Firstname.Substring(0, 4).ToUpper <> "FLAG")
+            Do Until (Strings.Left(Firstname, 4).ToUpper <> "FLAG")
                 i = Integer.Parse(Firstname.Substring(4, Firstname.IndexOf("=") - 4))
                 tabTriggers(nbTriggersInTab - 1).Flags(i).FlagIndex(tabTriggers(nbTriggersInTab - 1).Flags(i).nbFlags + 1) = Val(Mid(Firstname, InStr(Firstname, "=") + 1))
 

@@ -23,6 +23,11 @@ Public Class HistoryTests
         Assert.Equal({"H.20260101.txt", "H.20260102.txt"}, f.DList.Items.Cast(Of String)().OrderBy(Function(n) n).ToArray())
         CallPrivate(f, "DList_DoubleClick", f.DList, EventArgs.Empty)
         Assert.Equal("red orc" & vbLf & "plain line" & vbLf & "another orc" & vbLf, f.HistView.Text.Replace(vbCr, ""))
+        ' With no log selected, a double-click leaves the pane empty and shown.
+        f.DList.SelectedIndex = -1
+        CallPrivate(f, "DList_DoubleClick", f.DList, EventArgs.Empty)
+        Assert.Equal("", f.HistView.Text)
+        Assert.True(f.HistView.Visible)
         CloseMain(f)
     End Sub
 

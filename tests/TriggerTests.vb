@@ -67,6 +67,15 @@ Public Class TriggerTests
             f.btnTRGDelete.PerformClick()
             Assert.False(File.Exists(DataPath("triggers/goblin.trigger")))
             Assert.Equal(0, f.TList.Items.Count)
+
+            ' Deleting under the default name "?.trigger" deletes no other file.
+            File.WriteAllText(DataPath("triggers/a.trigger"), "pattern1=a" & vbCrLf & "action=#nop" & vbCrLf)
+            Answer("Deletion confirmation", "Yes")
+            f.btnTRGDelete.PerformClick()
+            Assert.True(File.Exists(DataPath("triggers/a.trigger")))
+            ' A double-click on the list with nothing selected loads nothing.
+            CallPrivate(f, "TList_DoubleClick", f.TList, EventArgs.Empty)
+            Assert.Equal("", f.txtTRGLabel.Text)
             CloseMain(f)
         End Using
     End Sub
@@ -88,6 +97,11 @@ Public Class TriggerTests
             Assert.True(Pump(Function() server.Received().Contains("override")))
             Pump(Function() False, 200)
             Assert.Equal("say hello bob" & vbCrLf & "say bye amy" & vbCrLf & "say override bob" & vbCrLf, server.Received())
+
+            File.WriteAllText(DataPath("macros/ten.macro"), "say %10 %1 [%2] [%20]" & vbCrLf)
+            Type(f, "@ten a b c d e f g h i j")
+            Assert.True(Pump(Function() server.Received().EndsWith("]" & vbCrLf)))
+            Assert.EndsWith("say override bob" & vbCrLf & "say j a [b] []" & vbCrLf, server.Received())
             CloseMain(f)
         End Using
     End Sub
@@ -118,6 +132,14 @@ Public Class TriggerTests
         f.BTNMacrosDelete.PerformClick()
         Assert.False(File.Exists(DataPath("macros/two.macro")))
         Assert.Equal(0, f.Mlist.Items.Count)
+
+        ' Deleting under the default name "?.macro" deletes no other file.
+        File.WriteAllText(DataPath("macros/a.macro"), "say a" & vbCrLf)
+        Answer("Deletion confirmation", "Yes")
+        f.BTNMacrosDelete.PerformClick()
+        Assert.True(File.Exists(DataPath("macros/a.macro")))
+        CallPrivate(f, "mList_DoubleClick", f.Mlist, EventArgs.Empty)
+        Assert.Equal("", f.txtMacrosLabel.Text)
 
         Type(f, "#OVERRIDE x")
         f.Command1.PerformClick()
