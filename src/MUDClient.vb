@@ -52,6 +52,8 @@ Public Class mudClient
             Connected = True
             RaiseEvent OnConnectionEvent(Me, Nothing)
         Catch ex As Exception
+            ' A socket that never connected is released before the error goes up.
+            If Not Connected Then clientSocket.Close()
             Throw New IOException("Connect failed", ex)
         End Try
         ' Reached only after a successful connect, since a failure throws above.
@@ -72,6 +74,8 @@ Public Class mudClient
             If Not clientSocket Is Nothing Then
                 clientSocket.Shutdown(SocketShutdown.Both)
                 clientSocket.Disconnect(True)
+                ' Connect makes a new socket, so this one is released here.
+                clientSocket.Close()
                 Connected = False
                 RaiseEvent OnDisConnectionEvent(Me, Nothing)
             End If

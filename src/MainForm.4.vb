@@ -392,7 +392,9 @@ thenext:
         Try
             IO.File.AppendAllText(CurrentFileName, X)
         Catch
-            IO.File.AppendAllText(CurrentFileName, vbCrLf & "ERROR : " & Err().Number & "/" & Err().Description & " on line " & Err().Source)
+            ' The log itself failed (no session yet, or its folder is gone), so the error goes to the
+            ' debug pane.
+            debug_print("ERROR : " & Err().Number & "/" & Err().Description & " on line " & Err().Source)
         End Try
 
 
@@ -663,6 +665,12 @@ thenext:
                 z1 = Asc(t.Substring(2, 1))
                 Call debug_print(valopt(z1) & ";")
                 firstSE = t.IndexOf(Chr(255) & Chr(240))
+                ' Without its end marker yet, the rest waits in Chunk for the next arrival.
+                If firstSE < 0 Then
+                    WAT(window).Chunk = t
+                    t = ""
+                    Exit Sub
+                End If
                 For i = 3 To firstSE - 1
                     debug_print(" Data(" & Asc(t.Substring(i, 1)) & ") ;")
                 Next i

@@ -116,6 +116,15 @@ Partial Class MainForm
             ' The label is drawn last so it sits on top of the fill, centred both ways in F_Rect.
             MyGraphics.DrawString(INF_2.GetValue(i1), MyFont, blackBrush, F_Rect, sf)
 
+            ' Every draw makes its own drawing objects, so each one is released here.
+            sf.Dispose()
+            MyFont.Dispose()
+            BlackPen.Dispose()
+            blackBrush.Dispose()
+            redBrush.Dispose()
+            whiteBrush.Dispose()
+            MyGraphics.Dispose()
+
         End Sub
     End Class
 #End Region

@@ -109,7 +109,7 @@ Public Class CommandTests
     End Sub
 
     <Fact>
-    Public Sub HelpAndUnknownKeywordsGoToTheDebugPane()
+    Public Sub HelpUnknownKeywordsAndLogErrorsGoToTheDebugPane()
         ResetData()
         Dim f = OpenMain()
         Type(f, "#HELP")
@@ -119,6 +119,10 @@ Public Class CommandTests
         Assert.Contains("MATH x y z t: calculates x=y(z,t)    y is one of + - * / ", f.DBGWindow.Text)
         Type(f, "#DANCE")
         Assert.Contains("Unknown key word DANCE", f.DBGWindow.Text)
+        ' With no session there is no log to write: the injected text still shows.
+        Type(f, "#INJECT a dragon")
+        Assert.Contains("A DRAGON", f.t.Text)
+        Assert.Contains("ERROR : ", f.DBGWindow.Text)
         CloseMain(f)
     End Sub
 

@@ -54,6 +54,12 @@ Public Class SessionTests
             Assert.DoesNotContain("secret", f.t.Text)
             Assert.True(Pump(Function() server.Received().Length >= 6))
             Assert.Equal(IAC & ChrW(254) & ChrW(1) & IAC & ChrW(251) & ChrW(3), server.Received())
+            ' A subnegotiation whose end comes in the next arrival.
+            server.Send("one" & IAC & ChrW(250) & ChrW(31) & ChrW(0) & ChrW(80))
+            Assert.True(Pump(Function() File.ReadAllText(f.CurrentFileName).Contains("one")))
+            server.Send(IAC & ChrW(240) & "two")
+            Assert.True(Pump(Function() f.t.Text.Contains("two")))
+            Assert.EndsWith("shownonetwo", f.t.Text)
             CloseMain(f)
         End Using
     End Sub
