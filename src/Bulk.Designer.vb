@@ -15,7 +15,7 @@ Partial Class Bulk
     Private Sub InitializeComponent()
         Me.TXT_Bulk = New System.Windows.Forms.TextBox()
         Me.OKButton = New System.Windows.Forms.Button()
-        Me.CancelButton_Renamed = New System.Windows.Forms.Button()
+        Me.CMD_Cancel = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'TXT_Bulk
@@ -39,23 +39,23 @@ Partial Class Bulk
         Me.OKButton.TabIndex = 1
         Me.OKButton.Text = "OK"
         '
-        'CancelButton_Renamed
+        'CMD_Cancel
         '
-        Me.CancelButton_Renamed.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CancelButton_Renamed.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.CancelButton_Renamed.Location = New System.Drawing.Point(397, 296)
-        Me.CancelButton_Renamed.Name = "CancelButton_Renamed"
-        Me.CancelButton_Renamed.Size = New System.Drawing.Size(75, 25)
-        Me.CancelButton_Renamed.TabIndex = 2
-        Me.CancelButton_Renamed.Text = "Cancel"
+        Me.CMD_Cancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CMD_Cancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.CMD_Cancel.Location = New System.Drawing.Point(397, 296)
+        Me.CMD_Cancel.Name = "CMD_Cancel"
+        Me.CMD_Cancel.Size = New System.Drawing.Size(75, 25)
+        Me.CMD_Cancel.TabIndex = 2
+        Me.CMD_Cancel.Text = "Cancel"
         '
         'Bulk
         '
-        Me.CancelButton = Me.CancelButton_Renamed
+        Me.CancelButton = Me.CMD_Cancel
         Me.ClientSize = New System.Drawing.Size(480, 329)
         Me.Controls.Add(Me.TXT_Bulk)
         Me.Controls.Add(Me.OKButton)
-        Me.Controls.Add(Me.CancelButton_Renamed)
+        Me.Controls.Add(Me.CMD_Cancel)
         Me.Name = "Bulk"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
@@ -66,5 +66,5 @@ Partial Class Bulk
 
     Public WithEvents TXT_Bulk As System.Windows.Forms.TextBox
     Public WithEvents OKButton As System.Windows.Forms.Button
-    Public WithEvents CancelButton_Renamed As System.Windows.Forms.Button
+    Public WithEvents CMD_Cancel As System.Windows.Forms.Button
 End Class

@@ -14,7 +14,7 @@ Partial Class DLG_SiteMan
         Me.CMD_SiteAdd = New System.Windows.Forms.Button
         Me.CMD_SiteDelete = New System.Windows.Forms.Button
         Me.SitesList = New System.Windows.Forms.ListBox
-        Me.CancelButton_Renamed = New System.Windows.Forms.Button
+        Me.CMD_Close = New System.Windows.Forms.Button
         Me.OKButton = New System.Windows.Forms.Button
         Me.Label3 = New System.Windows.Forms.Label
         Me.TXT_Desc = New System.Windows.Forms.TextBox
@@ -86,21 +86,21 @@ Partial Class DLG_SiteMan
         Me.SitesList.TabIndex = 10
         Me.SitesList.TabStop = False
         '
-        'CancelButton_Renamed
+        'CMD_Close
         '
-        Me.CancelButton_Renamed.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CancelButton_Renamed.BackColor = System.Drawing.SystemColors.Control
-        Me.CancelButton_Renamed.Cursor = System.Windows.Forms.Cursors.Default
-        Me.CancelButton_Renamed.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.CancelButton_Renamed.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton_Renamed.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.CancelButton_Renamed.Location = New System.Drawing.Point(451, 426)
-        Me.CancelButton_Renamed.Name = "CancelButton_Renamed"
-        Me.CancelButton_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.CancelButton_Renamed.Size = New System.Drawing.Size(81, 25)
-        Me.CancelButton_Renamed.TabIndex = 7
-        Me.CancelButton_Renamed.Text = "&Close"
-        Me.CancelButton_Renamed.UseVisualStyleBackColor = False
+        Me.CMD_Close.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CMD_Close.BackColor = System.Drawing.SystemColors.Control
+        Me.CMD_Close.Cursor = System.Windows.Forms.Cursors.Default
+        Me.CMD_Close.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.CMD_Close.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CMD_Close.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.CMD_Close.Location = New System.Drawing.Point(451, 426)
+        Me.CMD_Close.Name = "CMD_Close"
+        Me.CMD_Close.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.CMD_Close.Size = New System.Drawing.Size(81, 25)
+        Me.CMD_Close.TabIndex = 7
+        Me.CMD_Close.Text = "&Close"
+        Me.CMD_Close.UseVisualStyleBackColor = False
         '
         'OKButton
         '
@@ -400,7 +400,7 @@ Partial Class DLG_SiteMan
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 14)
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.CancelButton = Me.CancelButton_Renamed
+        Me.CancelButton = Me.CMD_Close
         Me.ClientSize = New System.Drawing.Size(595, 463)
         Me.Controls.Add(Me.CHK_MSMPSupport)
         Me.Controls.Add(Me.MSMPGrp)
@@ -416,7 +416,7 @@ Partial Class DLG_SiteMan
         Me.Controls.Add(Me.TXT_DNSIP)
         Me.Controls.Add(Me.SitesList)
         Me.Controls.Add(Me.Label31)
-        Me.Controls.Add(Me.CancelButton_Renamed)
+        Me.Controls.Add(Me.CMD_Close)
         Me.Controls.Add(Me.Label30)
         Me.Controls.Add(Me.OKButton)
         Me.Controls.Add(Me.Label28)
@@ -448,7 +448,7 @@ Partial Class DLG_SiteMan
     Public WithEvents CMD_SiteAdd As System.Windows.Forms.Button
     Public WithEvents CMD_SiteDelete As System.Windows.Forms.Button
     Public WithEvents SitesList As System.Windows.Forms.ListBox
-    Public WithEvents CancelButton_Renamed As System.Windows.Forms.Button
+    Public WithEvents CMD_Close As System.Windows.Forms.Button
     Public WithEvents OKButton As System.Windows.Forms.Button
     Public WithEvents Label3 As System.Windows.Forms.Label
     Public WithEvents TXT_Desc As System.Windows.Forms.TextBox

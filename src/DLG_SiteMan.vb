@@ -42,7 +42,7 @@ Friend Class DLG_SiteMan
         End Set
     End Property
 
-    Private Sub CancelButton_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelButton_Renamed.Click
+    Private Sub CMD_Close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CMD_Close.Click
         Me.Close()
     End Sub
 
@@ -128,7 +128,7 @@ Friend Class DLG_SiteMan
 
         ' LBound raises an error while t has never been filled; the handler sets i to -1 to mean
         ' no entries, and Resume Next carries on at the following line.
-        On Error GoTo Boi
+        On Error GoTo nosites
         i = LBound(t)
         On Error GoTo 0
 
@@ -137,7 +137,7 @@ Friend Class DLG_SiteMan
             SitesList.Items.Add((t(i).SName))
         Next
         Exit Sub
-Boi: i = -1
+nosites: i = -1
         Resume Next
     End Sub
 
@@ -200,7 +200,7 @@ nota:
         MSMPGrp.Visible = CHK_MSMPSupport.Checked
     End Sub
 
-    Private Sub MSMPCHK_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_MSMPSupport.CheckedChanged
+    Private Sub CHK_MSMPSupport_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHK_MSMPSupport.CheckedChanged
 
         MSMPGrp.Visible = CHK_MSMPSupport.Checked
 

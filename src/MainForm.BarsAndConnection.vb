@@ -200,7 +200,7 @@ Partial Class MainForm
             Try
                 ' A non-numeric port makes Integer.Parse throw, which shows the same message as a
                 ' failed connect.
-                s.Connect(Site_Renamed.Text, Integer.Parse(PPort.Text))
+                s.Connect(SiteHost.Text, Integer.Parse(PPort.Text))
                 CMD_DISCONNECT.Enabled = True
             Catch ex As Exception
                 MsgBox(("Error while trying to connect " + ex.Message))
@@ -263,7 +263,7 @@ Partial Class MainForm
 #End Region
 
 #Region "Gestion des connexions"
-    Private Sub CMD_SaveConnection_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_SaveConnection.Click
+    Private Sub CMD_SaveConnection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMD_SaveConnection.Click
         Dim value As Integer
 
         DLG_SiteMan.ShowDialog()
@@ -286,10 +286,10 @@ L1:
         CB_Connections.Items.Clear()
 
         If value <> -1 Then
-            Dim Crap As Integer
+            Dim i As Integer
 
-            For Crap = LBound(ListServers) To UBound(ListServers)
-                CB_Connections.Items.Add(ListServers(Crap).SName)
+            For i = LBound(ListServers) To UBound(ListServers)
+                CB_Connections.Items.Add(ListServers(i).SName)
             Next
             CB_Connections.SelectedIndex = 0
         End If
@@ -342,7 +342,7 @@ L1:
     End Structure
 
     Private Structure Trigger
-        Dim Name_Renamed As String
+        Dim Name As String
         Dim PartNumber As Integer
         Dim nbFlags As Integer
         <VBFixedArray(100)> Dim Flags() As ListFlag

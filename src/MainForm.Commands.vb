@@ -109,7 +109,7 @@ nope:
 		refresh_triggers()
 	End Sub
 	Private Sub CB_Connections_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CB_Connections.SelectedIndexChanged
-		Site_Renamed.Text = ListServers(CB_Connections.SelectedIndex).SDns
+		SiteHost.Text = ListServers(CB_Connections.SelectedIndex).SDns
 		PPort.Text = ListServers(CB_Connections.SelectedIndex).SDP
 		SPort.Text = ListServers(CB_Connections.SelectedIndex).SAP
 		' The chosen site also names the log folder used by the timer and the log list.

@@ -7,7 +7,7 @@ Partial Class MainForm
     Public WithEvents CB_Connections As System.Windows.Forms.ComboBox
     Public WithEvents SPort As System.Windows.Forms.TextBox
     Public WithEvents PPort As System.Windows.Forms.TextBox
-    Public WithEvents Site_Renamed As System.Windows.Forms.TextBox
+    Public WithEvents SiteHost As System.Windows.Forms.TextBox
     Public WithEvents InfoTabs As System.Windows.Forms.TabControl
     Public WithEvents _InfoTabs_TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents Panel4 As System.Windows.Forms.Panel

@@ -27,7 +27,7 @@ Partial Class MainForm
         Me.CB_Connections = New System.Windows.Forms.ComboBox()
         Me.SPort = New System.Windows.Forms.TextBox()
         Me.PPort = New System.Windows.Forms.TextBox()
-        Me.Site_Renamed = New System.Windows.Forms.TextBox()
+        Me.SiteHost = New System.Windows.Forms.TextBox()
         Me.InfoTabs = New System.Windows.Forms.TabControl()
         Me._InfoTabs_TabPage1 = New System.Windows.Forms.TabPage()
         Me.Panel4 = New System.Windows.Forms.Panel()
@@ -343,7 +343,7 @@ Partial Class MainForm
         Me.SplitContainer1.Panel1.Controls.Add(Me.CB_Connections)
         Me.SplitContainer1.Panel1.Controls.Add(Me.SPort)
         Me.SplitContainer1.Panel1.Controls.Add(Me.PPort)
-        Me.SplitContainer1.Panel1.Controls.Add(Me.Site_Renamed)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.SiteHost)
         Me.SplitContainer1.Panel1.Controls.Add(Me.InfoTabs)
         '
         'SplitContainer1.Panel2
@@ -492,20 +492,20 @@ Partial Class MainForm
         Me.PPort.TabIndex = 203
         Me.PPort.Text = "23"
         '
-        'Site_Renamed
+        'SiteHost
         '
-        Me.Site_Renamed.AcceptsReturn = True
-        Me.Site_Renamed.BackColor = System.Drawing.SystemColors.Window
-        Me.Site_Renamed.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me.Site_Renamed.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Site_Renamed.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Site_Renamed.Location = New System.Drawing.Point(3, 27)
-        Me.Site_Renamed.MaxLength = 0
-        Me.Site_Renamed.Name = "Site_Renamed"
-        Me.Site_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Site_Renamed.Size = New System.Drawing.Size(136, 20)
-        Me.Site_Renamed.TabIndex = 202
-        Me.Site_Renamed.Text = "mud.example"
+        Me.SiteHost.AcceptsReturn = True
+        Me.SiteHost.BackColor = System.Drawing.SystemColors.Window
+        Me.SiteHost.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.SiteHost.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SiteHost.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.SiteHost.Location = New System.Drawing.Point(3, 27)
+        Me.SiteHost.MaxLength = 0
+        Me.SiteHost.Name = "SiteHost"
+        Me.SiteHost.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.SiteHost.Size = New System.Drawing.Size(136, 20)
+        Me.SiteHost.TabIndex = 202
+        Me.SiteHost.Text = "mud.example"
         '
         'InfoTabs
         '

@@ -309,7 +309,7 @@ Partial Friend Class MainForm
 
     End Function
 	
-	Private Sub InfoTabs_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles SStab1.MouseUp
+	Private Sub SStab1_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles SStab1.MouseUp
 		' Sends focus back to the input box after a tab is clicked.
 		Text1.Focus()
 	End Sub
@@ -523,7 +523,7 @@ exit_:
             debug_print("loading trigger " & F & " from " & TriggersPath)
 
 
-            tabTriggers(nbTriggersInTab - 1).Name_Renamed = System.Windows.Forms.Application.StartupPath & TriggersPath & "\" & F
+            tabTriggers(nbTriggersInTab - 1).Name = System.Windows.Forms.Application.StartupPath & TriggersPath & "\" & F
             tabTriggers(nbTriggersInTab - 1).PartNumber = 1
 
             file = FreeFile
@@ -582,7 +582,7 @@ exit_:
                         ReDim Preserve tabTriggers(nbTriggersInTab - 1)
                     End If
                     tabTriggers(nbTriggersInTab - 1).Initialize()
-                    tabTriggers(nbTriggersInTab - 1).Name_Renamed = tabTriggers(sauve).Name_Renamed
+                    tabTriggers(nbTriggersInTab - 1).Name = tabTriggers(sauve).Name
                     ' The first entry is part 1, so the next group becomes part 2, and so on.
                     tabTriggers(nbTriggersInTab - 1).PartNumber = nbTriggersInTab - sauve
                     ' Every part gets a copy of the first part's flags.
@@ -629,7 +629,7 @@ exit_:
 
 
 
-    Private Sub Form_Terminate_Renamed()
+    Private Sub Form_Terminate()
         s.Disconnect()
     End Sub
 

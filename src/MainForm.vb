@@ -145,13 +145,13 @@ Partial Friend Class MainForm
     Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
         If Disposing Then
             ' A Static local in an instance method is kept per form instance, so
-            ' Form_Terminate_Renamed runs at most once per form even if Dispose(True) is called
+            ' Form_Terminate runs at most once per form even if Dispose(True) is called
             ' again.
             Static fTerminateCalled As Boolean
             If Not fTerminateCalled Then
                 ' This runs before components is disposed, so the terminate logic can still use
                 ' the form's components.
-                Form_Terminate_Renamed()
+                Form_Terminate()
                 fTerminateCalled = True
             End If
             If components IsNot Nothing Then

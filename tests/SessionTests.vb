@@ -15,7 +15,7 @@ Public Class SessionTests
         Using server As New LoopbackServer
             ResetData()
             Dim f = OpenConnected(server, False)
-            Assert.Equal("127.0.0.1", f.Site_Renamed.Text)
+            Assert.Equal("127.0.0.1", f.SiteHost.Text)
             Assert.False(f.CMD_CONNECT.Enabled)
             Pump(Function() False, 300)
             Assert.Equal("", server.Received())

@@ -8,7 +8,7 @@ Public Class StartTests
         Dim f = OpenMain()
         Assert.Equal({"First", "Second"}, f.CB_Connections.Items.Cast(Of String)().ToArray())
         Assert.Equal(0, f.CB_Connections.SelectedIndex)
-        Assert.Equal("127.0.0.1", f.Site_Renamed.Text)
+        Assert.Equal("127.0.0.1", f.SiteHost.Text)
         Assert.Equal("4000", f.PPort.Text)
         Assert.Equal("4001", f.SPort.Text)
         CloseMain(f)
@@ -43,7 +43,7 @@ Public Class StartTests
                 ' Save writes CONN.ZIG even when it has gone meanwhile.
                 File.Delete(DataPath("CONN.ZIG"))
                 d.OKButton.PerformClick()
-                d.CancelButton_Renamed.PerformClick()
+                d.CMD_Close.PerformClick()
             End Sub)
         f.CMD_SaveConnection.PerformClick()
         Assert.Equal({"SITE=Two", "SSNA=two", "SDNS=127.0.0.1", "SDNA=", "SDP_=4000", "SAP_=4001",
@@ -94,7 +94,7 @@ Public Class StartTests
 
             WhenShown(Of Bulk)(Sub(b)
                                    b.TXT_Bulk.Text = "say no"
-                                   b.CancelButton_Renamed.PerformClick()
+                                   b.CMD_Cancel.PerformClick()
                                End Sub)
             f.BTN_BULK.PerformClick()
             Pump(Function() False, 300)
