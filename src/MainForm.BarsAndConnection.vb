@@ -17,7 +17,7 @@ Partial Class MainForm
         Private ColorType As Long
         Private i1 As Long
         Private value As Integer
-        Private LHwnd As Control
+        Private BarPanel As Control
         Private INF_0() As String
         Private INF_1() As String
         Private INF_2() As String
@@ -32,24 +32,24 @@ Partial Class MainForm
             F_Rect = New RectangleF(x, y, width, height)
             ColorType = aColorType
             i1 = index
-            LHwnd = panel
+            BarPanel = panel
             INF_0 = inf0
             INF_1 = inf1
             INF_2 = inf2
         End Sub
 
         Public Function GetPanel() As Control
-            Return LHwnd
+            Return BarPanel
         End Function
 
         Public Sub DrawMe()
             ' Drawing goes straight to the control, so nothing persists; the panel's Paint handler
             ' calls DrawMe again whenever the panel is redrawn.
-            Dim MyGraphics As Graphics = LHwnd.CreateGraphics
-            Dim whiteBrush As New SolidBrush(Color.DimGray)
-            Dim redBrush As New SolidBrush(Color.Fuchsia)
-            Dim blackBrush As New SolidBrush(Color.Yellow)
-            Dim BlackPen As New Pen(Color.White)
+            Dim MyGraphics As Graphics = BarPanel.CreateGraphics
+            Dim backgroundBrush As New SolidBrush(Color.DimGray)
+            Dim fillBrush As New SolidBrush(Color.Fuchsia)
+            Dim textBrush As New SolidBrush(Color.Yellow)
+            Dim framePen As New Pen(Color.White)
             Dim MyFont As New Font("Arial", 8)
             Dim sf As New StringFormat
             Dim Percent As Double
@@ -69,35 +69,35 @@ Partial Class MainForm
                     ' second band, and 100 or more lands in Case Else.
                     Select Case Percent
                         Case Is < 25
-                            redBrush.Color = Color.LightCoral
+                            fillBrush.Color = Color.LightCoral
                         Case Is < 50
-                            redBrush.Color = Color.DarkKhaki
+                            fillBrush.Color = Color.DarkKhaki
                         Case Is < 75
-                            redBrush.Color = Color.SeaGreen
+                            fillBrush.Color = Color.SeaGreen
                         Case Is < 100
-                            redBrush.Color = Color.SkyBlue
+                            fillBrush.Color = Color.SkyBlue
                         Case Else
-                            redBrush.Color = Color.MediumSlateBlue
+                            fillBrush.Color = Color.MediumSlateBlue
                     End Select
                 Case 2
-                    redBrush.Color = Color.SeaGreen
+                    fillBrush.Color = Color.SeaGreen
                 Case 3
                     ' Same bands as type 1 in reverse order, so a low value shows the colour a
                     ' full type 1 bar would.
                     Select Case Percent
                         Case Is < 25
-                            redBrush.Color = Color.MediumSlateBlue
+                            fillBrush.Color = Color.MediumSlateBlue
                         Case Is < 50
-                            redBrush.Color = Color.SkyBlue
+                            fillBrush.Color = Color.SkyBlue
                         Case Is < 75
-                            redBrush.Color = Color.SeaGreen
+                            fillBrush.Color = Color.SeaGreen
                         Case Is < 100
-                            redBrush.Color = Color.DarkKhaki
+                            fillBrush.Color = Color.DarkKhaki
                         Case Else
-                            redBrush.Color = Color.LightCoral
+                            fillBrush.Color = Color.LightCoral
                     End Select
                 Case 4
-                    redBrush.Color = Color.Orchid
+                    fillBrush.Color = Color.Orchid
             End Select
 
             ' Only the width changes on each draw; the fill keeps I_Rect's origin and height.
@@ -106,23 +106,23 @@ Partial Class MainForm
 
             ' Order matters: background first, then the fill over it, then the outline last so the
             ' border stays visible over the fill.
-            MyGraphics.FillRectangle(whiteBrush, A_Rect)
-            MyGraphics.FillRectangle(redBrush, I_Rect)
-            MyGraphics.DrawRectangle(BlackPen, A_Rect)
+            MyGraphics.FillRectangle(backgroundBrush, A_Rect)
+            MyGraphics.FillRectangle(fillBrush, I_Rect)
+            MyGraphics.DrawRectangle(framePen, A_Rect)
 
             sf.Alignment = StringAlignment.Center
             sf.LineAlignment = StringAlignment.Center
 
             ' The label is drawn last so it sits on top of the fill, centred both ways in F_Rect.
-            MyGraphics.DrawString(INF_2.GetValue(i1), MyFont, blackBrush, F_Rect, sf)
+            MyGraphics.DrawString(INF_2.GetValue(i1), MyFont, textBrush, F_Rect, sf)
 
             ' Every draw makes its own drawing objects, so each one is released here.
             sf.Dispose()
             MyFont.Dispose()
-            BlackPen.Dispose()
-            blackBrush.Dispose()
-            redBrush.Dispose()
-            whiteBrush.Dispose()
+            framePen.Dispose()
+            textBrush.Dispose()
+            fillBrush.Dispose()
+            backgroundBrush.Dispose()
             MyGraphics.Dispose()
 
         End Sub

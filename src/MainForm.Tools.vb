@@ -186,7 +186,7 @@ Partial Friend Class MainForm
 	End Sub
 	
 	Private Sub DList_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DList.DoubleClick
-		Dim path As String
+		Dim piece As String
 		Dim buff As String
 		Dim size As Integer
 		Dim sofar As Integer
@@ -205,12 +205,12 @@ Partial Friend Class MainForm
             Do While buff.Length > 0
                 ' size - sofar is the length still in buff, so the last chunk takes whatever is
                 ' left.
-                path = buff.Substring(0, CType(IIf(size - sofar > 32768, 32768, size - sofar), Integer))
+                piece = buff.Substring(0, CType(IIf(size - sofar > 32768, 32768, size - sofar), Integer))
                 buff = buff.Substring(CType(IIf(size - sofar > 32768, 32768, size - sofar), Integer))
-                sofar += Len(path)
+                sofar += Len(piece)
                 ' Source 2 makes the replay parse ANSI and telnet codes the same way live text
                 ' does.
-                addText(path, 6, 2)
+                addText(piece, 6, 2)
                 ' For example, 16384 of 65536 characters shows "25".
                 Label8.Text = "Loading (" & ((sofar * 100) / size).ToString("00") & "%)"
                 ' Lets the window repaint the progress label and handle input between chunks.
