@@ -152,8 +152,8 @@ Partial Friend Class MainForm
                 If X.GetValue(0).ToString = "None" Then
                     X.SetValue("None", 1)
                 End If
-                info1_2(21) = X.GetValue(1).ToString
-                All_Bars(21).DrawMe()
+                info1_2(MONEY) = X.GetValue(1).ToString
+                All_Bars(MONEY).DrawMe()
             Case 2
                 MSMP_Name.Text = X.GetValue(f).ToString
             Case 3
@@ -193,40 +193,40 @@ Partial Friend Class MainForm
 				d = 0
 				_Info1_6.Text = Value.ToString
             Case 7
-                d = 8
-                X_0.SetValue(Value.ToString, 8)
+                d = HP
+                X_0.SetValue(Value.ToString, HP)
                 _Info1_7.Text = Value.ToString
             Case 8
-                d = 8
-                X_2.SetValue(Value.ToString, 8)
+                d = HP
+                X_2.SetValue(Value.ToString, HP)
             Case 9
-                d = 10
-                X_0.SetValue(Value.ToString, 10)
+                d = MANA
+                X_0.SetValue(Value.ToString, MANA)
                 _Info1_9.Text = Value.ToString
             Case 10
-                d = 10
-                X_2.SetValue(Value.ToString, 10)
+                d = MANA
+                X_2.SetValue(Value.ToString, MANA)
             Case 11
-                d = 12
-                X_0.SetValue(Value.ToString, 12)
+                d = MOVES
+                X_0.SetValue(Value.ToString, MOVES)
                 _Info1_11.Text = Value.ToString
             Case 12
-                d = 12
-                X_2.SetValue(Value.ToString, 12)
+                d = MOVES
+                X_2.SetValue(Value.ToString, MOVES)
             Case 13
-                d = 14
-                X_0.SetValue(Value.ToString, 14)
+                d = AUTO_UP
+                X_0.SetValue(Value.ToString, AUTO_UP)
                 _Info1_13.Text = Value.ToString
             Case 14
-                d = 14
-                X_2.SetValue(Value.ToString, 14)
+                d = AUTO_UP
+                X_2.SetValue(Value.ToString, AUTO_UP)
             Case 15
-                d = 16
-                X_0.SetValue(Value.ToString, 16)
+                d = TREE_FOR_100
+                X_0.SetValue(Value.ToString, TREE_FOR_100)
                 _Info1_15.Text = Value.ToString
             Case 16
-                d = 16
-                X_2.SetValue(Value.ToString, 16)
+                d = TREE_FOR_100
+                X_2.SetValue(Value.ToString, TREE_FOR_100)
             Case 17
                 d = 0
                 _Info1_17.Text = Value.ToString
@@ -234,16 +234,16 @@ Partial Friend Class MainForm
                 d = 0
                 _Info1_18.Text = Value.ToString
             Case 19
-                X_2.SetValue(Value.ToString, 20)
-                d = 20
+                X_2.SetValue(Value.ToString, POSITION)
+                d = POSITION
             Case 20
-                d = 20
-                X_0.SetValue(100.ToString, 20)
-                X_1.SetValue((100 - Value).ToString, 20)
+                d = POSITION
+                X_0.SetValue(100.ToString, POSITION)
+                X_1.SetValue((100 - Value).ToString, POSITION)
             Case 21
-                d = 21
-                X_0.SetValue(100.ToString, 21)
-                X_2.SetValue(info2(1), 21)
+                d = MONEY
+                X_0.SetValue(100.ToString, MONEY)
+                X_2.SetValue(info2(1), MONEY)
             Case 22
                 d = 0
                 _XInfo_3.Text = IIf(Value = 0, "<>", "<RP>").ToString

@@ -444,7 +444,7 @@ Partial Friend Class MainForm
 
         CTV = True
         ' All eight slots of WAT are reset: colour 7, not bold, ink on, and no pending chunk.
-        For i = 0 To 7
+        For i = 0 To NBWINDOWS
             WAT(i).LastColor = 7
             WAT(i).LastBold = False
             WAT(i).LastBackground = 0

@@ -65,7 +65,7 @@ Partial Friend Class MainForm
     ''' <summary>
     ''' Eight entries, indices 0 through 7.
     ''' </summary>
-    Dim WAT(7) As WindowAttribute
+    Dim WAT(NBWINDOWS) As WindowAttribute
     ''' <summary>
     ''' 102 buckets, indices 0 through 101.
     ''' </summary>
