@@ -166,7 +166,6 @@ nope:
 		Dim Param2 As String
 		Dim Param3 As String
 		Dim Param4 As String
-		Dim Result As String
 		Dim Param1Int As Integer
         Dim ResultDbl As Double
 
@@ -353,8 +352,7 @@ nope:
                 End Select
                 ' After a division by zero or an unknown operator ResultDbl is still 0, so the
                 ' variable is set to "0".
-                Result = ResultDbl.ToString
-                SetVal(Param1, Result)
+                SetVal(Param1, ResultDbl.ToString)
             Case "OVERRIDE"
                 Param1 = GetFirstWord(sCmd)
                 OverRide = Param1

@@ -146,20 +146,20 @@ Partial Friend Class MainForm
 
         Select Case f
             Case 0
-                _Info2_0.Text = X.GetValue(f).ToString
+                _Info2_0.Text = X(f)
 
             Case 1
                 If X.GetValue(0).ToString = "None" Then
                     X.SetValue("None", 1)
                 End If
-                info1_2(MONEY) = X.GetValue(1).ToString
+                info1_2(MONEY) = X(1)
                 All_Bars(MONEY).DrawMe()
             Case 2
-                MSMP_Name.Text = X.GetValue(f).ToString
+                MSMP_Name.Text = X(f)
             Case 3
-                MSMP_Class.Text = X.GetValue(f).ToString
+                MSMP_Class.Text = X(f)
             Case 4
-                MSMP_RACE.Text = X.GetValue(f).ToString
+                MSMP_RACE.Text = X(f)
 
         End Select
 
@@ -263,10 +263,10 @@ Partial Friend Class MainForm
                 _Info1_27.Text = Value.ToString
             Case 28
                 d = 0
-                _XInfo_2.Text = IIf(Value = 0, "Good", IIf(Value = 1, "Neutral", "Evil").ToString).ToString
+                _XInfo_2.Text = IIf(Value = 0, "Good", IIf(Value = 1, "Neutral", "Evil")).ToString
             Case 29
                 d = 0
-                _XInfo_2.ForeColor = CType(IIf(Value = 0, Color.LightGreen, CType(IIf(Value = 1, Color.Yellow, Color.Tomato), Color)), Color)
+                _XInfo_2.ForeColor = CType(IIf(Value = 0, Color.LightGreen, IIf(Value = 1, Color.Yellow, Color.Tomato)), Color)
             Case 30
                 d = 0
                 _Info1_30.Text = Value.ToString
@@ -499,12 +499,10 @@ thenext:
 	
 	Private Sub InterpretAnsi(ByRef Aseq As String, ByRef window As Integer, ByRef WT As System.Windows.Forms.RichTextBox, ByRef source As Integer)
         Dim ansiText As String
-		Dim T As String
 		Dim p As Integer
 		Dim termin As String
 		
-		T = VB.Right(Aseq, 1)
-		termin = UCase(T)
+		termin = UCase(VB.Right(Aseq, 1))
         Select Case termin
 
             Case "M"
@@ -532,33 +530,30 @@ thenext:
 	End Sub
 	
 	Private Function valopt(ByRef f As Integer) As String
-        Dim str As String
-
         Select Case f
             Case 1
-                str = " echo "
+                valopt = " echo "
             Case 3
-                str = " suppress go ahead "
+                valopt = " suppress go ahead "
             Case 5
-                str = " status "
+                valopt = " status "
             Case 6
-                str = " timing mark "
+                valopt = " timing mark "
             Case 24
-                str = " terminal type "
+                valopt = " terminal type "
             Case 31
-                str = " negotiate about window size "
+                valopt = " negotiate about window size "
             Case 32
-                str = " terminal speed "
+                valopt = " terminal speed "
             Case 33
-                str = " remote flow control "
+                valopt = " remote flow control "
             Case 34
-                str = " linemode "
+                valopt = " linemode "
             Case 36
-                str = " environment variables "
+                valopt = " environment variables "
             Case Else
-                str = "unknown valopt " & f
+                valopt = "unknown valopt " & f
         End Select
-        valopt = str
 		
 	End Function
 	

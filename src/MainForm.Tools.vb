@@ -353,7 +353,7 @@ Partial Friend Class MainForm
 			txtMacrosLabel.Text = Mlist.Items(Mlist.SelectedIndex).ToString
             file = FreeFile()
 
-            FileOpen(file, System.Windows.Forms.Application.StartupPath & "\macros\" & (CType(IIf(((MListName.Text <> "Main") And (OverRide <> "")), OverRide & "\", ""), String)).ToString & Mlist.Items(Mlist.SelectedIndex), OpenMode.Input, OpenAccess.Default, OpenShare.Shared)
+            FileOpen(file, System.Windows.Forms.Application.StartupPath & "\macros\" & CStr(IIf(MListName.Text <> "Main" And OverRide <> "", OverRide & "\", "")) & Mlist.Items(Mlist.SelectedIndex), OpenMode.Input, OpenAccess.Default, OpenShare.Shared)
             Do Until EOF(file)
                 Fread = LineInput(file)
                 txtMacrosCommands.Text = txtMacrosCommands.Text & Fread
